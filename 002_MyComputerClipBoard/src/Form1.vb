@@ -221,4 +221,8 @@ Public Class Form1
         End Try
     End Sub
 
+    Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
+        Me.Close()
+    End Sub
+
 End Class
