@@ -64,7 +64,7 @@ Public Class MyComputerClipBoardTests
     <Fact>
     Public Sub Limpar_empties_the_clipboard_and_the_form()
         form.btnColocarTexto.PerformClick()
-        form.btnObterTexto.PerformClick()
+        Assert.Empty(ClickCaptions(form.btnObterTexto))
         form.picImagem.Image = form.picMac.Image
         form.btnLimpar.PerformClick()
         Assert.Null(form.picImagem.Image)
