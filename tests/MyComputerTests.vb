@@ -39,7 +39,8 @@ Public Class MyComputerTests
         form.chkExecucaoContinua.Checked = True
         Assert.Empty(ClickCaptions(form.btnExecutarSomRecurso))
         ' One pass can't write more than the whole sound: more means it plays again.
-        Assert.True(WaitPlayed(Global.My_Computer.My.Resources.sax.Length + 1) > Global.My_Computer.My.Resources.sax.Length)
+        Dim wholeSound = Global.My_Computer.My.Resources.sax.Length
+        Assert.True(WaitPlayed(wholeSound + 1) > wholeSound)
         form.btnParar.PerformClick()
         Threading.Thread.Sleep(200)
         Dim afterStop = PlayedBytes()
