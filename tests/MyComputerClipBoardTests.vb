@@ -30,6 +30,9 @@ Public Class MyComputerClipBoardTests
 
     <Fact>
     Public Sub Audio_goes_to_the_clipboard_and_plays_from_there()
+        ' Mono's File.Delete does not map a Windows path, so the file is named as it is stored.
+        File.Delete("c:/dados/wav/sax.wav")
+        Assert.Equal({"Erro"}, ClickCaptions(form.btnColocarAudio))
         WriteWave("c:\dados\wav\sax.wav")
         PlayedReset()
         form.btnColocarAudio.PerformClick()
@@ -53,12 +56,9 @@ Public Class MyComputerClipBoardTests
 
     <Fact>
     Public Sub Obter_buttons_report_an_empty_clipboard()
-        form.txtDados.Text = "antes"
-        For Each button In {form.btnObterTexto, form.btnObterImagem, form.btnObterAudio, form.btnObterArquivos}
+        For Each button In {form.btnObterTexto, form.btnObterImagem, form.btnObterAudio, form.btnObterArquivos, form.btnObterDados}
             Assert.Single(ClickCaptions(button))
         Next
-        Assert.Empty(ClickCaptions(form.btnObterDados))
-        Assert.Equal("antes", form.txtDados.Text)
     End Sub
 
     <Fact>

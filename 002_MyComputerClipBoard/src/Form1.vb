@@ -92,8 +92,8 @@ Public Class Form1
 
     Private Sub btnObterDados_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnObterDados.Click
 
-        ' If the Pessoa format is absent or the cast fails, obj stays Nothing and reading its
-        ' fields throws; the empty Catch then leaves txtDados as it was.
+        ' If the clipboard is empty, the Pessoa format is absent or the cast fails, obj stays
+        ' Nothing and a message is shown, as the other buttons do.
         Try
             ' Declara um objeto para manter os dados
             Dim obj As Pessoa = Nothing
@@ -109,7 +109,7 @@ Public Class Form1
 
             ' Chama o método GetDataPresent para determinar
             ' se o formato necessário está no objeto de dados
-            If (iData.GetDataPresent(format)) Then
+            If (iData IsNot Nothing AndAlso iData.GetDataPresent(format)) Then
 
                 ' Se for, converte o objeto.
                 obj = TryCast(iData.GetData(format), Pessoa)
@@ -117,7 +117,11 @@ Public Class Form1
             End If
             ' Neste ponto, o objeto obj conterá os dados do ClipBoard
 
-            txtDados.Text = obj.Nome & "  //  " & obj.Email
+            If obj Is Nothing Then
+                MessageBox.Show("Não existem dados na área de transferência.")
+            Else
+                txtDados.Text = obj.Nome & "  //  " & obj.Email
+            End If
 
         Catch ex As Exception
 
@@ -163,8 +167,8 @@ Public Class Form1
     End Sub
 
     ''' <summary>
-    ''' If the wave file cannot be read, the exception is caught before SetAudio, so the clipboard
-    ''' keeps its previous content.
+    ''' If the wave file cannot be read, the error is shown and SetAudio is not reached, so the
+    ''' clipboard keeps its previous content.
     ''' </summary>
     Private Sub btnColocarAudio_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnColocarAudio.Click
         Try
@@ -176,6 +180,8 @@ Public Class Form1
             My.Computer.Clipboard.SetAudio(audio)
 
         Catch ex As Exception
+
+            MessageBox.Show("Erro :" + ex.Message, "Erro", MessageBoxButtons.OK, MessageBoxIcon.Asterisk)
 
         End Try
 
