@@ -29,10 +29,7 @@ Public Class Form1
 
     End Sub
 
-    ''' <summary>
-    ''' This handles btnExecutarSomRecurso and plays the embedded sax stream, not a system sound.
-    ''' </summary>
-    Private Sub btnExecutarSomSistema_Click(sender As Object, e As EventArgs) Handles btnExecutarSomRecurso.Click
+    Private Sub btnExecutarSomRecurso_Click(sender As Object, e As EventArgs) Handles btnExecutarSomRecurso.Click
         Try
 
             If (chkExecucaoContinua.Checked) Then
@@ -60,7 +57,7 @@ Public Class Form1
         My.Computer.Audio.Stop()
     End Sub
 
-    Private Sub btnExecutarSomSistema_Click_1(sender As Object, e As EventArgs) Handles btnExecutarSomSistema.Click
+    Private Sub btnExecutarSomSistema_Click(sender As Object, e As EventArgs) Handles btnExecutarSomSistema.Click
 
         My.Computer.Audio.PlaySystemSound(Media.SystemSounds.Asterisk)
 
