@@ -201,7 +201,7 @@ Public Class Form1
             arquivo.Add("C:\dados\mensagem.txt")
             arquivo.Add("C:\dados\teste.txt")
             ' Adiciona os nomes dos arquivos no objeto dataobject
-            dObject.SetData(DataFormats.FileDrop, False, CType(arquivo.ToArray(GetType(System.String)), String()))
+            dObject.SetData(DataFormats.FileDrop, False, arquivo.ToArray(GetType(System.String)))
 
             ' Define qual dataObject será usado como formato
             My.Computer.Clipboard.SetDataObject(dObject)
